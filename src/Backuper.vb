@@ -60,8 +60,8 @@ Public Class Backuper
             Dim customfolder As String = ""
             For Each newSubDir As String In Directory.GetDirectories(userprofilefolder)
                 ' Skips folders that have their own checkbox and legacy or system profile folders.
-                ' The match is exact and case-sensitive against "profile\Name".
-                If newSubDir <> userprofilefolder & "\Documents" And newSubDir <> userprofilefolder & "\Pictures" And newSubDir <> userprofilefolder & "\Music" And newSubDir <> userprofilefolder & "\Videos" And newSubDir <> userprofilefolder & "\Downloads" And newSubDir <> userprofilefolder & "\Desktop" And newSubDir <> userprofilefolder & "\AppData" And newSubDir <> userprofilefolder & "\Application Data" And newSubDir <> userprofilefolder & "\Local Settings" And newSubDir <> userprofilefolder & "\My Documents" And newSubDir <> userprofilefolder & "\My Pictures" And newSubDir <> userprofilefolder & "\My Music" And newSubDir <> userprofilefolder & "\My Videos" And newSubDir <> userprofilefolder & "\Cookies" And newSubDir <> userprofilefolder & "\NetHood" And newSubDir <> userprofilefolder & "\PrintHood" And newSubDir <> userprofilefolder & "\Start Menu" And newSubDir <> userprofilefolder & "\SendTo" And newSubDir <> userprofilefolder & "\Recent" Then
+                ' The match is exact and case-sensitive against the folder's own name.
+                If Path.GetFileName(newSubDir) <> "Documents" And Path.GetFileName(newSubDir) <> "Pictures" And Path.GetFileName(newSubDir) <> "Music" And Path.GetFileName(newSubDir) <> "Videos" And Path.GetFileName(newSubDir) <> "Downloads" And Path.GetFileName(newSubDir) <> "Desktop" And Path.GetFileName(newSubDir) <> "AppData" And Path.GetFileName(newSubDir) <> "Application Data" And Path.GetFileName(newSubDir) <> "Local Settings" And Path.GetFileName(newSubDir) <> "My Documents" And Path.GetFileName(newSubDir) <> "My Pictures" And Path.GetFileName(newSubDir) <> "My Music" And Path.GetFileName(newSubDir) <> "My Videos" And Path.GetFileName(newSubDir) <> "Cookies" And Path.GetFileName(newSubDir) <> "NetHood" And Path.GetFileName(newSubDir) <> "PrintHood" And Path.GetFileName(newSubDir) <> "Start Menu" And Path.GetFileName(newSubDir) <> "SendTo" And Path.GetFileName(newSubDir) <> "Recent" Then
                     customfolder = newSubDir
                     customfolder = customfolder.Replace(userprofilefolder, "")
                     If Not Directory.Exists(folderToStore & customfolder) Then
@@ -89,8 +89,7 @@ Public Class Backuper
                 Directory.CreateDirectory(folderToStore & "\Documents")
             End If
             Dim customfolder As String = ""
-            ' Only subdirectories are enumerated, so files lying directly in Documents are not
-            ' part of this loop.
+            ' Subdirectories are copied here; files lying directly in Documents follow the loop.
             For Each newSubDir As String In Directory.GetDirectories(userprofilefolder & "\Documents")
                 If newSubDir <> userprofilefolder & "\Documents\My Pictures" And newSubDir <> userprofilefolder & "\Documents\My Music" And newSubDir <> userprofilefolder & "\Documents\My Videos" Then
                     customfolder = newSubDir
@@ -102,6 +101,9 @@ Public Class Backuper
                     ' target, e.g. when backing up twice into the same folder.
                     FileIO.FileSystem.CopyDirectory(newSubDir, folderToStore & "\Documents" & customfolder)
                 End If
+            Next
+            For Each docFile As String In Directory.GetFiles(userprofilefolder & "\Documents")
+                File.Copy(docFile, folderToStore & "\Documents\" & Path.GetFileName(docFile), True)
             Next
             Form1.ProgressBar1.Value = Form1.ProgressBar1.Value + 1
             Form1.Refresh()
@@ -211,7 +213,7 @@ Public Class Backuper
         If WinVer >= 10000 Then
             WinVerName = "10"
         End If
-        If WinVer <= 10000 And WinVer >= 8000 Then
+        If WinVer < 10000 And WinVer >= 8000 Then
             WinVerName = "8"
         End If
         If WinVer >= 7600 And WinVer < 8000 Then
