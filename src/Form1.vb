@@ -148,8 +148,8 @@ Public Class Form1
 
         ' When this folder exists, SelectedPath is switched to it, so every check below looks
         ' inside it.
-        If IO.Directory.Exists(FolderBrowserDialog1.SelectedPath & "TransferToolferenBackups") Then
-            FolderBrowserDialog1.SelectedPath = FolderBrowserDialog1.SelectedPath & "TransferToolferenBackups"
+        If IO.Directory.Exists(FolderBrowserDialog1.SelectedPath & "\TransferToolferenBackups") Then
+            FolderBrowserDialog1.SelectedPath = FolderBrowserDialog1.SelectedPath & "\TransferToolferenBackups"
         End If
 
         Label21.Text = "Drive to Restore Data From: " & FolderBrowserDialog1.SelectedPath

@@ -59,11 +59,9 @@ Public Class Restorer
             Form1.Refresh()
             'Copy Folders in Folder root
             For Each d As String In Directory.GetDirectories(TargetLocat)
-                ' Exact, case-sensitive string match against TargetLocat plus a backslash. Folders
-                ' handled by their own sections, and the listed profile folders, are skipped here.
-                ' If the selected path ends in a backslash, as a drive root does, no entry matches
-                ' and every folder is copied at this step.
-                If d = TargetLocat + "\Documents" Or d = TargetLocat + "\Pictures" Or d = TargetLocat + "\Music" Or d = TargetLocat + "\Videos" Or d = TargetLocat + "\Downloads" Or d = TargetLocat + "\Desktop" Or d = TargetLocat + "\AppData" Or d = TargetLocat + "\Application Data" Or d = TargetLocat + "\Local Settings" Or d = TargetLocat + "\My Documents" Or d = TargetLocat + "\My Pictures" Or d = TargetLocat + "\My Music" Or d = TargetLocat + "\My Videos" Then
+                ' Exact, case-sensitive match against the folder's own name. Folders handled by
+                ' their own sections, and the listed profile folders, are skipped here.
+                If Path.GetFileName(d) = "Documents" Or Path.GetFileName(d) = "Pictures" Or Path.GetFileName(d) = "Music" Or Path.GetFileName(d) = "Videos" Or Path.GetFileName(d) = "Downloads" Or Path.GetFileName(d) = "Desktop" Or Path.GetFileName(d) = "AppData" Or Path.GetFileName(d) = "Application Data" Or Path.GetFileName(d) = "Local Settings" Or Path.GetFileName(d) = "My Documents" Or Path.GetFileName(d) = "My Pictures" Or Path.GetFileName(d) = "My Music" Or Path.GetFileName(d) = "My Videos" Then
 
                 Else
                     file1 = d

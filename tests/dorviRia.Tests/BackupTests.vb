@@ -16,17 +16,8 @@ Public Class BackupTests
     Private Sub ChooseTarget(folder As String)
         form1.Button1.PerformClick()
         form1.FolderBrowserDialog1.SelectedPath = folder
-        Using New Answers(DialogResult.Cancel)
-            form1.Button5.PerformClick()
-        End Using
+        ClickAnswering(form1.Button5, DialogResult.Cancel)
     End Sub
-
-    Private Function StartBackup(ParamArray replies As DialogResult()) As List(Of String)
-        Using answers As New Answers(replies)
-            form1.Button4.PerformClick()
-            Return answers.Said
-        End Using
-    End Function
 
     Private Shared Sub Put(file As String, Optional text As String = "data")
         Directory.CreateDirectory(Path.GetDirectoryName(file))
@@ -51,7 +42,7 @@ Public Class BackupTests
         Put(Path.Combine(themes, "TranscodedWallpaper"), "picture")
         ChooseTarget(target)
 
-        Assert.Equal({"The Backup has been Completed Successfully."}, StartBackup(DialogResult.OK))
+        Assert.Equal({"The Backup has been Completed Successfully."}, ClickAnswering(form1.Button4, DialogResult.OK))
         For Each file In sections
             Assert.True(IO.File.Exists(Path.Combine(backup, file)), file)
         Next
@@ -68,11 +59,11 @@ Public Class BackupTests
         Put(Path.Combine(backup, "old.txt"))
         ChooseTarget(target)
 
-        Assert.Single(StartBackup(DialogResult.No))
+        Assert.Single(ClickAnswering(form1.Button4, DialogResult.No))
         Assert.True(IO.File.Exists(Path.Combine(backup, "old.txt")))
         Assert.False(IO.File.Exists(Path.Combine(backup, "winversion")))
 
-        Assert.Equal("The Backup has been Completed Successfully.", StartBackup(DialogResult.Yes, DialogResult.OK)(1))
+        Assert.Equal("The Backup has been Completed Successfully.", ClickAnswering(form1.Button4, DialogResult.Yes, DialogResult.OK)(1))
         Assert.False(IO.File.Exists(Path.Combine(backup, "old.txt")))
         Assert.True(IO.File.Exists(Path.Combine(backup, "winversion")))
     End Sub
@@ -85,7 +76,7 @@ Public Class BackupTests
         Microsoft.Win32.Registry.SetValue(desktopKey, "WallPaper", Path.Combine(profile, "gone.jpg"))
         Try
             ChooseTarget(target)
-            StartBackup(DialogResult.OK)
+            ClickAnswering(form1.Button4, DialogResult.OK)
         Finally
             Microsoft.Win32.Registry.SetValue(desktopKey, "WallPaper", wallpaper)
         End Try
@@ -100,7 +91,7 @@ Public Class BackupTests
         Microsoft.Win32.Registry.SetValue(versionKey, "CurrentBuildNumber", build)
         Try
             ChooseTarget(target)
-            StartBackup(DialogResult.OK)
+            ClickAnswering(form1.Button4, DialogResult.OK)
         Finally
             Microsoft.Win32.Registry.SetValue(versionKey, "CurrentBuildNumber", standIn)
         End Try

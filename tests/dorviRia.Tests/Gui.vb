@@ -10,6 +10,14 @@ Friend Module Gui
         If Not Forms.Form1.Visible Then Forms.Form1.Show()
         Return Forms.Form1
     End Function
+
+    ''' <summary>Clicks the button, answering the modal boxes it opens with the replies; returns what they said.</summary>
+    Friend Function ClickAnswering(button As Button, ParamArray replies As DialogResult()) As List(Of String)
+        Using answers As New Answers(replies)
+            button.PerformClick()
+            Return answers.Said
+        End Using
+    End Function
 End Module
 
 ''' <summary>
