@@ -11,38 +11,25 @@ Friend Module Gui
         Return Forms.Form1
     End Function
 
-    ''' <summary>Clicks the button, answering the modal boxes it opens with the replies; returns what they said.</summary>
+    ''' <summary>
+    ''' Clicks the button, answering the modal boxes it opens, in turn, with the replies; returns what
+    ''' each said: a message box's text, else the window's title.
+    ''' </summary>
     Friend Function ClickAnswering(button As Button, ParamArray replies As DialogResult()) As List(Of String)
-        Using answers As New Answers(replies)
+        Dim said As New List(Of String)
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each box As Form In New ArrayList(Application.OpenForms)
+                                           If box.Modal AndAlso box.Visible AndAlso said.Count < replies.Length Then
+                                               Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                               said.Add(If(text Is Nothing, box.Text, CStr(text.GetValue(box))))
+                                               box.DialogResult = replies(said.Count - 1)
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
             button.PerformClick()
-            Return answers.Said
         End Using
+        Return said
     End Function
 End Module
-
-''' <summary>
-''' Answers the modal boxes that open while it is in use, in turn, with the given replies, and keeps
-''' what each said: a message box's text, else the window's title.
-''' </summary>
-Friend Class Answers
-    Implements IDisposable
-    Friend ReadOnly Said As New List(Of String)
-    Private ReadOnly timer As New Timer With {.Interval = 100}
-
-    Friend Sub New(ParamArray replies As DialogResult())
-        AddHandler timer.Tick, Sub()
-                                   For Each box As Form In New ArrayList(Application.OpenForms)
-                                       If box.Modal AndAlso box.Visible AndAlso Said.Count < replies.Length Then
-                                           Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                           Said.Add(If(text Is Nothing, box.Text, CStr(text.GetValue(box))))
-                                           box.DialogResult = replies(Said.Count - 1)
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        timer.Dispose()
-    End Sub
-End Class
