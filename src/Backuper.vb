@@ -38,9 +38,9 @@ Public Class Backuper
         Dim folderToStore As String = ""
         Dim userprofilefolder As String = GetFolderPath(SpecialFolder.UserProfile)
         Dim systemfolder As String = GetFolderPath(SpecialFolder.System)
-        ' Turns "C:\Windows\system32" into "C:\", so appending "Users\Public\..." gives
-        ' "C:\Users\Public\...".
-        systemfolder = systemfolder.Replace("Windows\system32", "")
+        ' Turns "C:\Windows\system32", in any letter case, into "C:\", so appending
+        ' "Users\Public\..." gives "C:\Users\Public\...".
+        systemfolder = Replace(systemfolder, "Windows\system32", "", Compare:=CompareMethod.Text)
         ' A root such as "D:\" already ends in "\", giving "D:\TransferToolWindowsBackups" without
         ' a doubled separator.
         If SeparatorChar = "\" Then
@@ -73,7 +73,7 @@ Public Class Backuper
                         ' failure there ends Backup before BkupDone.
                         FileIO.FileSystem.CopyDirectory(newSubDir, folderToStore & customfolder)
                     Catch ex As Exception
-                        Console.WriteLine("Cannot copy", newSubDir, ex)
+                        Console.WriteLine("Cannot copy {0}: {1}", newSubDir, ex)
                     End Try
                 End If
             Next

@@ -28,9 +28,9 @@ Public Class Restorer
         If Form1.quitnow Then
             Exit Sub
         End If
-        ' Every checked section adds exactly 1 to this bar, up to 9 in total. ProgressBar2.Maximum
-        ' must be at least the number of checked options, or setting Value throws
-        ' ArgumentOutOfRangeException.
+        ' Every checked section that runs adds exactly 1 to this bar, up to 9 in total.
+        ' ProgressBar2.Maximum must be at least the number of checked options, or setting Value
+        ' throws ArgumentOutOfRangeException.
         Form1.ProgressBar2.Value = 0
         Dim file1 As String = ""
         Dim Selpat As String = Form1.FolderBrowserDialog1.SelectedPath
@@ -65,20 +65,19 @@ Public Class Restorer
 
                 Else
                     file1 = d
-                    ' Replace removes every occurrence of the backup root, not just the prefix.
-                    ' The leading backslash is kept, so "E:\Bk\Projects" becomes "\Projects" and
-                    ' HomeLocat & file1 is "C:\Users\x\Projects".
-                    file1 = file1.Replace(TargetLocat, "")
+                    ' The folder's own name after a backslash, so "E:\Projects" becomes "\Projects"
+                    ' and HomeLocat & file1 is "C:\Users\x\Projects", even when the backup root is
+                    ' a drive root that ends in a backslash.
+                    file1 = "\" & Path.GetFileName(d)
                     If System.IO.Directory.Exists(HomeLocat & file1) Then
                     Else
                         ' Creates the matching folder in the profile so the file copies below have
                         ' a destination.
                         System.IO.Directory.CreateDirectory(HomeLocat & file1)
                     End If
-                    ' Only files directly inside each subfolder are copied. Anything two or more
-                    ' levels below the section root is not restored, and no deeper folders are
-                    ' created.
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchTopLevelOnly)
+                    ' Every file in the subfolder's tree is copied to the same relative path,
+                    ' and CopyFile creates the deeper folders.
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                         ' Lowercased so "Desktop.ini" and "DESKTOP.INI" are both skipped. The
                         ' ".lnk" test below is case-sensitive, so a file ending in ".LNK" is still
                         ' copied.
@@ -93,9 +92,9 @@ Public Class Restorer
                                     ' Overwrite is True, so an existing file in the profile with
                                     ' the same name is replaced. A failed file is only logged, and
                                     ' the loop continues with the next one.
-                                    My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & "\" & Path.GetFileName(foundFile), True)
+                                    My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
                                 Catch ex As Exception
-                                    Console.WriteLine("Couldn't copy", foundFile)
+                                    Console.WriteLine("Couldn't copy {0}", foundFile)
                                 End Try
                             End If
                         End If
@@ -131,13 +130,11 @@ Public Class Restorer
             Form1.Refresh()
         End If
 
-        If Form1.DocFldrRstrChkBox.Checked Then
+        If Form1.DocFldrRstrChkBox.Checked And Directory.Exists(orgTargetLocat & "\Documents") Then
             Form1.Label17.Text = "Documents"
             Form1.Refresh()
-            ' If this option is checked but the backup has no Documents folder, GetFiles throws
-            ' DirectoryNotFoundException. Nothing in Restore catches it, so later sections and
-            ' RstrDone are not reached. The same applies to Pictures, Music, Videos, Downloads and
-            ' Desktop.
+            ' Skipped when the backup has no Documents folder, so the later sections and RstrDone
+            ' still run. The same applies to Pictures, Music, Videos, Downloads and Desktop.
             TargetLocat = orgTargetLocat & "\Documents"
             HomeLocat = orgHomeLocat & "\Documents"
             Console.WriteLine(HomeLocat)
@@ -148,7 +145,7 @@ Public Class Restorer
                 Console.Write(d)
                 ' Subfolders of Documents with these names are skipped. All other subfolders,
                 ' including ones named like a section, are copied into the profile's Documents.
-                If d = TargetLocat + "\My Documents" Or d = TargetLocat + "\My Pictures" Or d = TargetLocat + "\Music" Or d = TargetLocat + "\Videos" Or d = TargetLocat + "\Downloads" Or d = TargetLocat + "\Desktop" Or d = TargetLocat + "\AppData" Or d = TargetLocat + "\Application Data" Or d = TargetLocat + "\Local Settings" Or d = TargetLocat + "\My Documents" Or d = TargetLocat + "\My Pictures" Or d = TargetLocat + "\My Music" Or d = TargetLocat + "\My Videos" Then
+                If d = TargetLocat + "\My Documents" Or d = TargetLocat + "\My Pictures" Or d = TargetLocat + "\My Documents" Or d = TargetLocat + "\My Pictures" Or d = TargetLocat + "\My Music" Or d = TargetLocat + "\My Videos" Then
 
                 Else
                     file1 = d
@@ -157,7 +154,7 @@ Public Class Restorer
                     Else
                         System.IO.Directory.CreateDirectory(HomeLocat & file1)
                     End If
-                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchTopLevelOnly)
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                         Dim fn As String = LCase(Path.GetFileName(foundFile))
                         If fn = "desktop.ini" Then
                             Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -167,9 +164,9 @@ Public Class Restorer
                             Else
                                 Console.WriteLine(foundFile)
                                 Try
-                                    My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & "\" & Path.GetFileName(foundFile), True)
+                                    My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
                                 Catch ex As Exception
-                                    Console.WriteLine("Couldn't copy", foundFile)
+                                    Console.WriteLine("Couldn't copy {0}", foundFile)
                                 End Try
                             End If
                         End If
@@ -202,7 +199,7 @@ Public Class Restorer
             Form1.Refresh()
         End If
 
-        If Form1.PicFldrRstrChkBox.Checked Then
+        If Form1.PicFldrRstrChkBox.Checked And Directory.Exists(orgTargetLocat & "\Pictures") Then
             Form1.Label17.Text = "Pictures"
             Form1.Refresh()
             TargetLocat = orgTargetLocat & "\Pictures"
@@ -212,8 +209,8 @@ Public Class Restorer
             Console.WriteLine(Directory.GetFiles(TargetLocat))
 
             ' Unlike the root and Documents sections, there is no exclusion list here. Every
-            ' subfolder of Pictures is copied one level deep. Music, Videos, Downloads and Desktop
-            ' follow the same pattern.
+            ' subfolder of Pictures is copied with its whole tree. Music, Videos, Downloads and
+            ' Desktop follow the same pattern.
             For Each d As String In Directory.GetDirectories(TargetLocat)
                 Console.Write(d)
 
@@ -223,7 +220,7 @@ Public Class Restorer
                 Else
                     System.IO.Directory.CreateDirectory(HomeLocat & file1)
                 End If
-                For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchTopLevelOnly)
+                For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                     Dim fn As String = LCase(Path.GetFileName(foundFile))
                     If fn = "desktop.ini" Then
                         Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -233,9 +230,9 @@ Public Class Restorer
                         Else
                             Console.WriteLine(foundFile)
                             Try
-                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & "\" & Path.GetFileName(foundFile), True)
+                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
                             Catch ex As Exception
-                                Console.WriteLine("Couldn't copy", foundFile)
+                                Console.WriteLine("Couldn't copy {0}", foundFile)
                             End Try
                         End If
                     End If
@@ -266,7 +263,7 @@ Public Class Restorer
             Form1.Refresh()
         End If
 
-        If Form1.MusicFldrRstrChkBox.Checked Then
+        If Form1.MusicFldrRstrChkBox.Checked And Directory.Exists(orgTargetLocat & "\Music") Then
             Form1.Label17.Text = "Music"
             Form1.Refresh()
             TargetLocat = orgTargetLocat & "\Music"
@@ -284,7 +281,7 @@ Public Class Restorer
                 Else
                     System.IO.Directory.CreateDirectory(HomeLocat & file1)
                 End If
-                For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchTopLevelOnly)
+                For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                     Dim fn As String = LCase(Path.GetFileName(foundFile))
                     If fn = "desktop.ini" Then
                         Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -294,9 +291,9 @@ Public Class Restorer
                         Else
                             Console.WriteLine(foundFile)
                             Try
-                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & "\" & Path.GetFileName(foundFile), True)
+                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
                             Catch ex As Exception
-                                Console.WriteLine("Couldn't copy", foundFile)
+                                Console.WriteLine("Couldn't copy {0}", foundFile)
                             End Try
                         End If
                     End If
@@ -327,7 +324,7 @@ Public Class Restorer
             Form1.Refresh()
         End If
 
-        If Form1.VidFldrRstrChkBox.Checked Then
+        If Form1.VidFldrRstrChkBox.Checked And Directory.Exists(orgTargetLocat & "\Videos") Then
             Form1.Label17.Text = "Videos"
             Form1.Refresh()
             TargetLocat = orgTargetLocat & "\Videos"
@@ -345,7 +342,7 @@ Public Class Restorer
                 Else
                     System.IO.Directory.CreateDirectory(HomeLocat & file1)
                 End If
-                For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchTopLevelOnly)
+                For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                     Dim fn As String = LCase(Path.GetFileName(foundFile))
                     If fn = "desktop.ini" Then
                         Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -355,9 +352,9 @@ Public Class Restorer
                         Else
                             Console.WriteLine(foundFile)
                             Try
-                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & "\" & Path.GetFileName(foundFile), True)
+                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
                             Catch ex As Exception
-                                Console.WriteLine("Couldn't copy", foundFile)
+                                Console.WriteLine("Couldn't copy {0}", foundFile)
                             End Try
                         End If
                     End If
@@ -388,7 +385,7 @@ Public Class Restorer
             Form1.Refresh()
         End If
 
-        If Form1.DownFldrRstrChkBox.Checked Then
+        If Form1.DownFldrRstrChkBox.Checked And Directory.Exists(orgTargetLocat & "\Downloads") Then
             Form1.Label17.Text = "Downloads"
             Form1.Refresh()
             TargetLocat = orgTargetLocat & "\Downloads"
@@ -406,7 +403,7 @@ Public Class Restorer
                 Else
                     System.IO.Directory.CreateDirectory(HomeLocat & file1)
                 End If
-                For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchTopLevelOnly)
+                For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                     Dim fn As String = LCase(Path.GetFileName(foundFile))
                     If fn = "desktop.ini" Then
                         Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -416,9 +413,9 @@ Public Class Restorer
                         Else
                             Console.WriteLine(foundFile)
                             Try
-                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & "\" & Path.GetFileName(foundFile), True)
+                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
                             Catch ex As Exception
-                                Console.WriteLine("Couldn't copy", foundFile)
+                                Console.WriteLine("Couldn't copy {0}", foundFile)
                             End Try
                         End If
                     End If
@@ -449,7 +446,7 @@ Public Class Restorer
             Form1.Refresh()
         End If
 
-        If Form1.DeskFldrRstrChkBox.Checked Then
+        If Form1.DeskFldrRstrChkBox.Checked And Directory.Exists(orgTargetLocat & "\Desktop") Then
             Form1.Label17.Text = "Desktop"
             Form1.Refresh()
             TargetLocat = orgTargetLocat & "\Desktop"
@@ -467,7 +464,7 @@ Public Class Restorer
                 Else
                     System.IO.Directory.CreateDirectory(HomeLocat & file1)
                 End If
-                For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchTopLevelOnly)
+                For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                     Dim fn As String = LCase(Path.GetFileName(foundFile))
                     If fn = "desktop.ini" Then
                         Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -479,9 +476,9 @@ Public Class Restorer
                         Else
                             Console.WriteLine(foundFile)
                             Try
-                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & "\" & Path.GetFileName(foundFile), True)
+                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
                             Catch ex As Exception
-                                Console.WriteLine("Couldn't copy", foundFile)
+                                Console.WriteLine("Couldn't copy {0}", foundFile)
                             End Try
                         End If
                     End If
@@ -549,8 +546,7 @@ Public Class Restorer
             Form1.ProgressBar2.Value = Form1.ProgressBar2.Value + 1
             Form1.Refresh()
         End If
-        ' Runs only when Restore got this far. It is not reached after the quitnow exit or an
-        ' exception from a missing section folder.
+        ' Runs only when Restore got this far. It is not reached after the quitnow exit.
         Form1.RstrDone()
     End Sub
 End Class

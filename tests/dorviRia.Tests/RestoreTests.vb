@@ -24,9 +24,9 @@ Public Class RestoreTests
         Next
     End Sub
 
-    Private Sub ChooseBackup()
+    Private Sub ChooseBackup(Optional folder As String = Nothing)
         form1.Button2.PerformClick()
-        form1.FolderBrowserDialog1.SelectedPath = drive
+        form1.FolderBrowserDialog1.SelectedPath = If(folder, drive)
         ClickAnswering(form1.Button6, DialogResult.Cancel)
     End Sub
 
@@ -55,14 +55,14 @@ Public Class RestoreTests
 
     <Fact>
     Public Sub RestoreCopiesTheCheckedSectionsAndSetsTheWallpaper()
-        Put("RestoredProject/plan.txt", "RestoredProject/desktop.ini", "RestoredProject/app.lnk", "restored-loose.txt",
-            "Documents/RestoredLetters/a.txt", "Documents/restored-notes.txt", "Pictures/restored.jpg", "Music/restored.mp3",
+        Put("RestoredProject/plan.txt", "RestoredProject/sub/deep.txt", "RestoredProject/desktop.ini", "RestoredProject/app.lnk", "restored-loose.txt",
+            "Documents/RestoredLetters/a.txt", "Documents/RestoredLetters/2020/old.txt", "Documents/restored-notes.txt", "Pictures/restored.jpg", "Music/restored.mp3",
             "Videos/restored.mp4", "Downloads/restored.zip", "Desktop/restored.txt", "Desktop/restored.lnk", "DesktopBackground/TranscodedWallpaper")
         ChooseBackup()
         form1.MusicFldrRstrChkBox.Checked = False
 
         Assert.Equal({"The Restore has been Completed Successfully."}, RestoreNow(DialogResult.OK))
-        For Each file In {"RestoredProject/plan.txt", "restored-loose.txt", "Documents/RestoredLetters/a.txt", "Documents/restored-notes.txt", "Pictures/restored.jpg", "Videos/restored.mp4", "Downloads/restored.zip", "Desktop/restored.txt"}
+        For Each file In {"RestoredProject/plan.txt", "RestoredProject/sub/deep.txt", "restored-loose.txt", "Documents/RestoredLetters/a.txt", "Documents/RestoredLetters/2020/old.txt", "Documents/restored-notes.txt", "Pictures/restored.jpg", "Videos/restored.mp4", "Downloads/restored.zip", "Desktop/restored.txt"}
             Assert.Equal(file, IO.File.ReadAllText(Path.Combine(profile, file)))
         Next
         For Each file In {"RestoredProject/desktop.ini", "RestoredProject/app.lnk", "Desktop/restored.lnk", "Music/restored.mp3"}
@@ -74,13 +74,24 @@ Public Class RestoreTests
     End Sub
 
     <Fact>
-    Public Sub AMissingWallpaperIsReportedAndTheRestoreFinishes()
-        Put("Pictures/restored-again.jpg")
+    Public Sub AMissingWallpaperOrSectionFolderStillFinishesTheRestore()
+        Put("Documents/gone.txt", "Pictures/restored-again.jpg")
         Directory.CreateDirectory(Path.Combine(backup, "DesktopBackground"))
         ChooseBackup()
+        Directory.Delete(Path.Combine(backup, "Documents"), True)
 
         Dim said = RestoreNow(DialogResult.OK, DialogResult.OK)
         Assert.StartsWith("There was an error setting the wallpaper", said(0))
         Assert.Equal("The Restore has been Completed Successfully.", said(1))
+        Assert.True(IO.File.Exists(Path.Combine(profile, "Pictures/restored-again.jpg")))
+    End Sub
+
+    <Fact>
+    Public Sub ABackupPickedAtAPathEndingInASeparatorRestoresIntoTheProfile()
+        Put("RootRestored/r.txt")
+        ChooseBackup(backup & Path.DirectorySeparatorChar)
+
+        Assert.Equal({"The Restore has been Completed Successfully."}, RestoreNow(DialogResult.OK))
+        Assert.True(IO.File.Exists(Path.Combine(profile, "RootRestored/r.txt")))
     End Sub
 End Class
