@@ -17,7 +17,6 @@ Public Class Restorer
     ''' Public and initialised here, but Restore assigns it again before use.
     ''' </summary>
     Public imageTarget As String = Environment.GetFolderPath(System.Environment.SpecialFolder.UserProfile) + "\DesktopBackground\TranscodedWallpaper"
-    Dim pic As Bitmap = New Bitmap(1600, 900)
     Private Sub Restorer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The designer also sets Opacity 0, Minimized and ShowInTaskbar False, so this form is
         ' never seen. It serves only as the holder of Restore.
@@ -64,7 +63,6 @@ Public Class Restorer
                 If Path.GetFileName(d) = "Documents" Or Path.GetFileName(d) = "Pictures" Or Path.GetFileName(d) = "Music" Or Path.GetFileName(d) = "Videos" Or Path.GetFileName(d) = "Downloads" Or Path.GetFileName(d) = "Desktop" Or Path.GetFileName(d) = "AppData" Or Path.GetFileName(d) = "Application Data" Or Path.GetFileName(d) = "Local Settings" Or Path.GetFileName(d) = "My Documents" Or Path.GetFileName(d) = "My Pictures" Or Path.GetFileName(d) = "My Music" Or Path.GetFileName(d) = "My Videos" Then
 
                 Else
-                    file1 = d
                     ' The folder's own name after a backslash, so "E:\Projects" becomes "\Projects"
                     ' and HomeLocat & file1 is "C:\Users\x\Projects", even when the backup root is
                     ' a drive root that ends in a backslash.
@@ -105,8 +103,6 @@ Public Class Restorer
             ' Loose files at the top of the backup folder go straight into the profile root, with
             ' the same skip rules as above.
             For Each f As String In Directory.GetFiles(TargetLocat)
-                file1 = f
-                file1 = file1.Replace(TargetLocat, "")
                 Dim fn As String = LCase(Path.GetFileName(f))
                 If fn = "desktop.ini" Then
                     Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -175,8 +171,6 @@ Public Class Restorer
             Next
 
             For Each f As String In Directory.GetFiles(TargetLocat)
-                file1 = f
-                file1 = file1.Replace(TargetLocat, "")
                 Dim fn As String = LCase(Path.GetFileName(f))
                 If fn = "desktop.ini" Then
                     Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -240,8 +234,6 @@ Public Class Restorer
             Next
 
             For Each f As String In Directory.GetFiles(TargetLocat)
-                file1 = f
-                file1 = file1.Replace(TargetLocat, "")
                 Dim fn As String = LCase(Path.GetFileName(f))
                 If fn = "desktop.ini" Then
                     Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -301,8 +293,6 @@ Public Class Restorer
             Next
 
             For Each f As String In Directory.GetFiles(TargetLocat)
-                file1 = f
-                file1 = file1.Replace(TargetLocat, "")
                 Dim fn As String = LCase(Path.GetFileName(f))
                 If fn = "desktop.ini" Then
                     Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -362,8 +352,6 @@ Public Class Restorer
             Next
 
             For Each f As String In Directory.GetFiles(TargetLocat)
-                file1 = f
-                file1 = file1.Replace(TargetLocat, "")
                 Dim fn As String = LCase(Path.GetFileName(f))
                 If fn = "desktop.ini" Then
                     Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -423,8 +411,6 @@ Public Class Restorer
             Next
 
             For Each f As String In Directory.GetFiles(TargetLocat)
-                file1 = f
-                file1 = file1.Replace(TargetLocat, "")
                 Dim fn As String = LCase(Path.GetFileName(f))
                 If fn = "desktop.ini" Then
                     Console.WriteLine("Desktop INI Found, ignoring file...")
@@ -486,8 +472,6 @@ Public Class Restorer
             Next
 
             For Each f As String In Directory.GetFiles(TargetLocat)
-                file1 = f
-                file1 = file1.Replace(TargetLocat, "")
                 Dim fn As String = LCase(Path.GetFileName(f))
                 If fn = "desktop.ini" Then
                     Console.WriteLine("Desktop INI Found, ignoring file...")
