@@ -141,7 +141,7 @@ Public Class Restorer
                 Console.Write(d)
                 ' Subfolders of Documents with these names are skipped. All other subfolders,
                 ' including ones named like a section, are copied into the profile's Documents.
-                If d = TargetLocat + "\My Documents" Or d = TargetLocat + "\My Pictures" Or d = TargetLocat + "\My Documents" Or d = TargetLocat + "\My Pictures" Or d = TargetLocat + "\My Music" Or d = TargetLocat + "\My Videos" Then
+                If d = TargetLocat + "\My Documents" Or d = TargetLocat + "\My Pictures" Or d = TargetLocat + "\My Music" Or d = TargetLocat + "\My Videos" Then
 
                 Else
                     file1 = d
