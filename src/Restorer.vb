@@ -31,7 +31,7 @@ Public Class Restorer
         ' ProgressBar2.Maximum must be at least the number of checked options, or setting Value
         ' throws ArgumentOutOfRangeException.
         Form1.ProgressBar2.Value = 0
-        Dim file1 As String = ""
+        Dim relativeFolder As String = ""
         Dim Selpat As String = Form1.FolderBrowserDialog1.SelectedPath
         ' Throws ArgumentOutOfRangeException when SelectedPath is empty, so a folder must already
         ' be chosen before Restore is called.
@@ -64,14 +64,14 @@ Public Class Restorer
 
                 Else
                     ' The folder's own name after a backslash, so "E:\Projects" becomes "\Projects"
-                    ' and HomeLocat & file1 is "C:\Users\x\Projects", even when the backup root is
-                    ' a drive root that ends in a backslash.
-                    file1 = "\" & Path.GetFileName(d)
-                    If System.IO.Directory.Exists(HomeLocat & file1) Then
+                    ' and HomeLocat & relativeFolder is "C:\Users\x\Projects", even when the
+                    ' backup root is a drive root that ends in a backslash.
+                    relativeFolder = "\" & Path.GetFileName(d)
+                    If System.IO.Directory.Exists(HomeLocat & relativeFolder) Then
                     Else
                         ' Creates the matching folder in the profile so the file copies below have
                         ' a destination.
-                        System.IO.Directory.CreateDirectory(HomeLocat & file1)
+                        System.IO.Directory.CreateDirectory(HomeLocat & relativeFolder)
                     End If
                     ' Every file in the subfolder's tree is copied to the same relative path,
                     ' and CopyFile creates the deeper folders.
@@ -90,7 +90,7 @@ Public Class Restorer
                                     ' Overwrite is True, so an existing file in the profile with
                                     ' the same name is replaced. A failed file is only logged, and
                                     ' the loop continues with the next one.
-                                    My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
+                                    My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & relativeFolder & foundFile.Substring(Path.GetFullPath(d).Length), True)
                                 Catch ex As Exception
                                     Console.WriteLine("Couldn't copy {0}", foundFile)
                                 End Try
@@ -144,11 +144,11 @@ Public Class Restorer
                 If d = TargetLocat + "\My Documents" Or d = TargetLocat + "\My Pictures" Or d = TargetLocat + "\My Music" Or d = TargetLocat + "\My Videos" Then
 
                 Else
-                    file1 = d
-                    file1 = file1.Replace(TargetLocat, "")
-                    If System.IO.Directory.Exists(HomeLocat & file1) Then
+                    relativeFolder = d
+                    relativeFolder = relativeFolder.Replace(TargetLocat, "")
+                    If System.IO.Directory.Exists(HomeLocat & relativeFolder) Then
                     Else
-                        System.IO.Directory.CreateDirectory(HomeLocat & file1)
+                        System.IO.Directory.CreateDirectory(HomeLocat & relativeFolder)
                     End If
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                         Dim fn As String = LCase(Path.GetFileName(foundFile))
@@ -160,7 +160,7 @@ Public Class Restorer
                             Else
                                 Console.WriteLine(foundFile)
                                 Try
-                                    My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
+                                    My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & relativeFolder & foundFile.Substring(Path.GetFullPath(d).Length), True)
                                 Catch ex As Exception
                                     Console.WriteLine("Couldn't copy {0}", foundFile)
                                 End Try
@@ -208,11 +208,11 @@ Public Class Restorer
             For Each d As String In Directory.GetDirectories(TargetLocat)
                 Console.Write(d)
 
-                file1 = d
-                file1 = file1.Replace(TargetLocat, "")
-                If System.IO.Directory.Exists(HomeLocat & file1) Then
+                relativeFolder = d
+                relativeFolder = relativeFolder.Replace(TargetLocat, "")
+                If System.IO.Directory.Exists(HomeLocat & relativeFolder) Then
                 Else
-                    System.IO.Directory.CreateDirectory(HomeLocat & file1)
+                    System.IO.Directory.CreateDirectory(HomeLocat & relativeFolder)
                 End If
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                     Dim fn As String = LCase(Path.GetFileName(foundFile))
@@ -224,7 +224,7 @@ Public Class Restorer
                         Else
                             Console.WriteLine(foundFile)
                             Try
-                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
+                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & relativeFolder & foundFile.Substring(Path.GetFullPath(d).Length), True)
                             Catch ex As Exception
                                 Console.WriteLine("Couldn't copy {0}", foundFile)
                             End Try
@@ -267,11 +267,11 @@ Public Class Restorer
             For Each d As String In Directory.GetDirectories(TargetLocat)
                 Console.Write(d)
 
-                file1 = d
-                file1 = file1.Replace(TargetLocat, "")
-                If System.IO.Directory.Exists(HomeLocat & file1) Then
+                relativeFolder = d
+                relativeFolder = relativeFolder.Replace(TargetLocat, "")
+                If System.IO.Directory.Exists(HomeLocat & relativeFolder) Then
                 Else
-                    System.IO.Directory.CreateDirectory(HomeLocat & file1)
+                    System.IO.Directory.CreateDirectory(HomeLocat & relativeFolder)
                 End If
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                     Dim fn As String = LCase(Path.GetFileName(foundFile))
@@ -283,7 +283,7 @@ Public Class Restorer
                         Else
                             Console.WriteLine(foundFile)
                             Try
-                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
+                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & relativeFolder & foundFile.Substring(Path.GetFullPath(d).Length), True)
                             Catch ex As Exception
                                 Console.WriteLine("Couldn't copy {0}", foundFile)
                             End Try
@@ -326,11 +326,11 @@ Public Class Restorer
             For Each d As String In Directory.GetDirectories(TargetLocat)
                 Console.Write(d)
 
-                file1 = d
-                file1 = file1.Replace(TargetLocat, "")
-                If System.IO.Directory.Exists(HomeLocat & file1) Then
+                relativeFolder = d
+                relativeFolder = relativeFolder.Replace(TargetLocat, "")
+                If System.IO.Directory.Exists(HomeLocat & relativeFolder) Then
                 Else
-                    System.IO.Directory.CreateDirectory(HomeLocat & file1)
+                    System.IO.Directory.CreateDirectory(HomeLocat & relativeFolder)
                 End If
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                     Dim fn As String = LCase(Path.GetFileName(foundFile))
@@ -342,7 +342,7 @@ Public Class Restorer
                         Else
                             Console.WriteLine(foundFile)
                             Try
-                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
+                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & relativeFolder & foundFile.Substring(Path.GetFullPath(d).Length), True)
                             Catch ex As Exception
                                 Console.WriteLine("Couldn't copy {0}", foundFile)
                             End Try
@@ -385,11 +385,11 @@ Public Class Restorer
             For Each d As String In Directory.GetDirectories(TargetLocat)
                 Console.Write(d)
 
-                file1 = d
-                file1 = file1.Replace(TargetLocat, "")
-                If System.IO.Directory.Exists(HomeLocat & file1) Then
+                relativeFolder = d
+                relativeFolder = relativeFolder.Replace(TargetLocat, "")
+                If System.IO.Directory.Exists(HomeLocat & relativeFolder) Then
                 Else
-                    System.IO.Directory.CreateDirectory(HomeLocat & file1)
+                    System.IO.Directory.CreateDirectory(HomeLocat & relativeFolder)
                 End If
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                     Dim fn As String = LCase(Path.GetFileName(foundFile))
@@ -401,7 +401,7 @@ Public Class Restorer
                         Else
                             Console.WriteLine(foundFile)
                             Try
-                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
+                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & relativeFolder & foundFile.Substring(Path.GetFullPath(d).Length), True)
                             Catch ex As Exception
                                 Console.WriteLine("Couldn't copy {0}", foundFile)
                             End Try
@@ -444,11 +444,11 @@ Public Class Restorer
             For Each d As String In Directory.GetDirectories(TargetLocat)
                 Console.Write(d)
 
-                file1 = d
-                file1 = file1.Replace(TargetLocat, "")
-                If System.IO.Directory.Exists(HomeLocat & file1) Then
+                relativeFolder = d
+                relativeFolder = relativeFolder.Replace(TargetLocat, "")
+                If System.IO.Directory.Exists(HomeLocat & relativeFolder) Then
                 Else
-                    System.IO.Directory.CreateDirectory(HomeLocat & file1)
+                    System.IO.Directory.CreateDirectory(HomeLocat & relativeFolder)
                 End If
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(d, FileIO.SearchOption.SearchAllSubDirectories)
                     Dim fn As String = LCase(Path.GetFileName(foundFile))
@@ -462,7 +462,7 @@ Public Class Restorer
                         Else
                             Console.WriteLine(foundFile)
                             Try
-                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & file1 & foundFile.Substring(Path.GetFullPath(d).Length), True)
+                                My.Computer.FileSystem.CopyFile(foundFile, HomeLocat & relativeFolder & foundFile.Substring(Path.GetFullPath(d).Length), True)
                             Catch ex As Exception
                                 Console.WriteLine("Couldn't copy {0}", foundFile)
                             End Try
