@@ -179,14 +179,14 @@ Public Class Backuper
             If Not Directory.Exists(folderToStore & "\DesktopBackground") Then
                 Directory.CreateDirectory(folderToStore & "\DesktopBackground")
             End If
-            Dim dtpbgpath As String = GetCurrentWallpaper()
+            Dim wallpaperPath As String = GetCurrentWallpaper()
             ' Removes the folder just created above, so the Themes copy starts from an empty
             ' target.
             If Directory.Exists(folderToStore & "\DesktopBackground") Then
                 Directory.Delete(folderToStore & "\DesktopBackground", True)
             End If
             ' An empty or missing wallpaper path falls back to copying the whole Themes folder.
-            If Not File.Exists(dtpbgpath) Then
+            If Not File.Exists(wallpaperPath) Then
                 FileIO.FileSystem.CopyDirectory(userprofilefolder & "\AppData\Roaming\Microsoft\Windows\Themes", folderToStore & "\DesktopBackground")
             Else
                 If Not Directory.Exists(folderToStore & "\DesktopBackground") Then
@@ -194,7 +194,7 @@ Public Class Backuper
                 End If
                 ' Stored under the fixed name TranscodedWallpaper with no extension, replacing any
                 ' earlier copy.
-                File.Copy(dtpbgpath, folderToStore & "\DesktopBackground\TranscodedWallpaper", True)
+                File.Copy(wallpaperPath, folderToStore & "\DesktopBackground\TranscodedWallpaper", True)
             End If
             Form1.ProgressBar1.Value = Form1.ProgressBar1.Value + 1
             Form1.Refresh()

@@ -32,10 +32,10 @@ Public Class Restorer
         ' throws ArgumentOutOfRangeException.
         Form1.ProgressBar2.Value = 0
         Dim relativeFolder As String = ""
-        Dim Selpat As String = Form1.FolderBrowserDialog1.SelectedPath
+        Dim FolderPath As String = Form1.FolderBrowserDialog1.SelectedPath
         ' Throws ArgumentOutOfRangeException when SelectedPath is empty, so a folder must already
         ' be chosen before Restore is called.
-        Dim Selpatend = Selpat.Substring(Selpat.Length - 1)
+        Dim SeparatorChar = FolderPath.Substring(FolderPath.Length - 1)
 
 
         TargetLocat = Form1.FolderBrowserDialog1.SelectedPath
